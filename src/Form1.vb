@@ -217,7 +217,8 @@ Public Class Form1
                 start = start + 1
                 sb = filetext.Substring(start, 10)
 
-                If sb = "Dorrero_GALDENIX" Then
+                ' Ten characters are read, so they are compared with the first ten of the tag's name.
+                If sb = "Dorrero_GA" Then
 
                     ' Each parameter is found by the first occurrence of its exact Number tag.
                     ' Including "</Number>" in the search keeps "<Number>1" from matching inside

@@ -14,6 +14,10 @@ Partial Public Class Form2
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TextBox35 As System.Windows.Forms.TextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Full path of the file last chosen in SaveFileDialog1. It is set by FileOk.
+    ''' </summary>
+    Dim savefile1 As String
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Height is the outer height, including the title bar and borders. The 30-unit margin must
@@ -352,6 +356,10 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
 
     End Sub
 
