@@ -19,7 +19,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Raised only when the user accepts a file, so a cancelled dialog leaves file1 unchanged.
+    ''' Raised only when the user accepts a file, so a cancelled dialog leaves file1 unset.
     ''' Opening the stream proves the file can be opened for reading. It is closed at once, and the
     ''' text is read again by name in Button2_Click.
     ''' </summary>
@@ -29,7 +29,7 @@ Public Class Form1
             Dim MyStream As Stream
             MyStream = OpenFileDialog1.OpenFile()
             ' file1 is assigned only after OpenFile succeeds. A file that cannot be opened leaves
-            ' the previous value in place.
+            ' it unset.
             file1 = OpenFileDialog1.FileName.ToString()
 
             If MyStream IsNot Nothing Then
@@ -51,7 +51,9 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         OpenFileDialog1.Title = "Please Select a File"
-        OpenFileDialog1.InitialDirectory = "C:temp"
+        OpenFileDialog1.InitialDirectory = "C:\temp"
+        ' Cleared first, so that only a file accepted in this dialog is parsed.
+        file1 = vbNullString
         ' The dialog result is not checked. Whether parsing runs depends only on file1, which
         ' FileOk sets when a file is accepted.
         OpenFileDialog1.ShowDialog()
@@ -220,6 +222,15 @@ Public Class Form1
                 ' Ten characters are read, so they are compared with the first ten of the tag's name.
                 If sb = "Dorrero_GA" Then
 
+                    ' The reads below take each value 25 characters after its "</Number>". So
+                    ' that any layout reads the same, what stands between that tag and the value
+                    ' is first made 25 spaces, an empty value element reads as -1 like a missing
+                    ' parameter, and the spaces added at the end keep every read window inside
+                    ' the text.
+                    filetext = System.Text.RegularExpressions.Regex.Replace(filetext, "</Number>\s*<[^>]*?(/>\s*|>)(?=<)", "</Number>" & Space(25) & "-1")
+                    filetext = System.Text.RegularExpressions.Regex.Replace(filetext, "</Number>\s*<[^>]*>", "</Number>" & Space(25))
+                    filetext = filetext & Space(100)
+
                     ' Each parameter is found by the first occurrence of its exact Number tag.
                     ' Including "</Number>" in the search keeps "<Number>1" from matching inside
                     ' "<Number>10</Number>". Later duplicates of the same tag are ignored. When
@@ -235,17 +246,13 @@ Public Class Form1
                         ' of "<Number>1</Number>", which is 25 characters after the closing
                         ' "</Number>". Each extra digit in the parameter number makes the tag one
                         ' character longer, so the offset is 44 for two digits, 45 for three and
-                        ' 46 for four. Any change in the spacing, indentation or line endings
-                        ' between the tag and its value in the exported file shifts every read.
+                        ' 46 for four.
                         start = start + 43
                         ' The value and the "<" that ends it must both lie inside the 100
-                        ' characters read here. Substring throws if fewer than 100 characters are
-                        ' left in the file after start. If no "<" falls inside the window, IndexOf
-                        ' gives -1 and the Substring on the next line but one throws.
+                        ' characters read here. If no "<" falls inside the window, IndexOf gives
+                        ' -1 and the Substring on the next line but one throws.
                         sb = filetext.Substring(start, 100)
-                        ' The value is the text up to the next "<". An empty element gives an
-                        ' empty string, not -1, and converting an empty string to a number later
-                        ' throws InvalidCastException.
+                        ' The value is the text up to the next "<".
                         a01 = sb.IndexOf("<")
                         a01 = sb.Substring(0, a01)
                     End If
@@ -1539,8 +1546,7 @@ Public Class Form1
                         a503 = start
                     Else
                         start = start + 45
-                        ' From parameter 503 on, only 50 characters are read. The file must have
-                        ' at least 50 characters after the value start, and the value must end
+                        ' From parameter 503 on, only 50 characters are read. The value must end
                         ' inside them.
                         sb = filetext.Substring(start, 50)
                         a503 = sb.IndexOf("<")
@@ -2516,19 +2522,21 @@ Public Class Form1
                     Else
                         Dim number As Integer
                         number = a34
-                        ' Bit 11 of a34 decides whether the fieldbus fields are filled. TextBox34,
-                        ' TextBox36 and TextBox37 are written only in this branch. Because form2
-                        ' is shared by every file opened, a file without bit 11 leaves those boxes
-                        ' showing the previous file's values.
+                        ' Bit 11 of a34 decides whether the fieldbus fields are filled. Because
+                        ' form2 is shared by every file opened, a file without bit 11 empties
+                        ' TextBox34, TextBox36 and TextBox37 and hides their labels, and a file
+                        ' with it shows the labels again.
                         number = number >> 11
                         number = number And 1
 
                         If number = 1 Then
                             form2.TextBox33.Text = a374
                             form2.TextBox34.Text = a378
+                            form2.Label36.Show()
+                            form2.Label37.Show()
 
                             ' a1024 is a String compared with the number -1, so it is converted to
-                            ' Double. A missing parameter matches, but an empty value throws.
+                            ' Double. A missing or empty parameter matches.
                             If a1024 = -1 Then
                                 form2.TextBox36.Text = "Parameter Unavailable"
                             Else
@@ -2555,10 +2563,11 @@ Public Class Form1
                                 End If
                             End If
                         Else
-                            ' These labels are hidden here and never shown again in this class, so
-                            ' they stay hidden for every later file shown in the same form2.
                             form2.Label36.Hide()
                             form2.Label37.Hide()
+                            form2.TextBox34.Text = ""
+                            form2.TextBox36.Text = ""
+                            form2.TextBox37.Text = ""
 
                             ' When bit 11 is clear, TextBox33 depends on bit 10 alone.
                             number = a34
@@ -2580,8 +2589,8 @@ Public Class Form1
                     form2.Show()
 
                     ' Clearing file1 makes the check at the top fail on the next click if that
-                    ' dialog is cancelled. The error branches return before this line and leave
-                    ' file1 set.
+                    ' dialog is cancelled. The error branches return before this line, and the
+                    ' next click clears file1 before its dialog.
                     file1 = vbNullString
 
                     If a501 = "-1" Then

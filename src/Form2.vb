@@ -42,16 +42,22 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
+    ''' Page counter of PrintPage, kept between its calls: 1 draws the first page and 2 draws the
+    ''' second. BeginPrint sets it back to 1, so each job starts on page one, even after a job that
+    ''' was cancelled or failed after page one.
+    ''' </summary>
+    Dim a As Integer = 1
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        a = 1
+    End Sub
+
+    ''' <summary>
     ''' Draws a fixed two-page report. Coordinates are in the default page unit of the print
     ''' Graphics, hundredths of an inch, and rows are 30 units apart. Label and value pairs are
     ''' matched only by sharing the same y value.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        ' Static keeps the page counter between PrintPage calls and between print jobs. 1 draws
-        ' the first page and 2 draws the second. The counter must be back at 1 when a job ends, or
-        ' the next Print starts on page two.
-        Static a As Integer = 1
-
         If a = 1 Then
 
             ' DrawImageUnscaled draws the logo at its own physical size, so a larger image can run
@@ -104,7 +110,7 @@ Partial Public Class Form2
             e.Graphics.DrawString(TextBox31.Text, TextBox31.Font, Brushes.Black, 250, 820)
             e.Graphics.DrawString(TextBox32.Text, TextBox32.Font, Brushes.Black, 250, 850)
 
-            e.Graphics.DrawString(Label6.Text, Label4.Font, Brushes.Black, 50, 900)
+            e.Graphics.DrawString(Label6.Text, Label6.Font, Brushes.Black, 50, 900)
             e.Graphics.DrawString(Label33.Text, Label33.Font, Brushes.Black, 50, 930)
             ' In VB, comparing a String to Nothing with = treats Nothing as "". This is the same
             ' blank test as the = "" checks further down.

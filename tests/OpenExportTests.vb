@@ -24,6 +24,20 @@ Public Class OpenExportTests
     End Sub
 
     <Fact>
+    Public Sub AnExportInAnotherLayoutIsReadTheSame()
+        ' Windows line endings and tab indentation, an empty value for parameter 10, and 501 as
+        ' the last parameter, so that the file ends soon after its value.
+        Dim export = Regex.Replace(File.ReadAllText(Example), "\n\s*", vbCrLf & vbTab).Replace(">2550<", "><")
+        export = Regex.Replace(export, "<Parameter>\s*<Number>10[24]\d</Number>.*?</Parameter>", "", RegexOptions.Singleline)
+        Using program As New Program
+            program.Open(WriteExport(export))
+            Dim report = program.Report
+            Assert.Empty(program.Messages)
+            Assert.Equal({"120745", "R2 03 1.04", "Parameter Unavailable", "v1.20"}, {report.TextBox38.Text, report.TextBox2.Text, report.TextBox11.Text, report.TextBox80.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FilesThatAreNotExportsGiveTheMessageAndNoReport()
         ' Shorter than ten characters, then long enough but without the root tag.
         For Each export In {"<a></a>", "<root></root>"}

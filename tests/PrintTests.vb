@@ -16,6 +16,12 @@ Public Class PrintTests
             program.Report.TextBox90.Text = "Customer A"
             Assert.Equal(2, Print(program.Report, "OK"))
             Assert.Equal(2, Print(program.Report, "OK"))
+            ' A job stopped after page one, then a whole one.
+            Dim stopAfterPageOne As PrintPageEventHandler = Sub(sender, e) e.Cancel = True
+            AddHandler program.Report.PrintDocument1.PrintPage, stopAfterPageOne
+            Assert.Equal(1, Print(program.Report, "OK"))
+            RemoveHandler program.Report.PrintDocument1.PrintPage, stopAfterPageOne
+            Assert.Equal(2, Print(program.Report, "OK"))
         End Using
     End Sub
 
