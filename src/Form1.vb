@@ -2828,14 +2828,14 @@ Public Class Form1
                     result = result & " sec(s)"
                     form2.TextBox57.Text = result
 
-                    'Revolutions
-                    Dim multiplier As String
+                    'Stroke
+                    Dim model As String
                     ' The stroke conversion depends on the model text already written to TextBox3,
                     ' not on a34 itself. The model names assigned earlier and the names compared
                     ' here must stay identical, or the stroke shows Parameter Unavailable.
-                    multiplier = form2.TextBox3.Text
+                    model = form2.TextBox3.Text
 
-                    If multiplier = "CVL 500" Then
+                    If model = "CVL 500" Then
 
                         result = a08
                         result2 = a07
@@ -2858,7 +2858,7 @@ Public Class Form1
 
                         form2.TextBox52.Text = result
 
-                    ElseIf multiplier = "CVL 1500" Or multiplier = "CVL 1000" Then
+                    ElseIf model = "CVL 1500" Or model = "CVL 1000" Then
 
                         result = a08
                         result2 = a07
@@ -2875,7 +2875,7 @@ Public Class Form1
 
                         form2.TextBox52.Text = result
 
-                    ElseIf multiplier = "CVL 5000" Then
+                    ElseIf model = "CVL 5000" Then
 
                         result = a08
                         result2 = a07
@@ -2890,7 +2890,7 @@ Public Class Form1
                         result = result & " (Inches)" & " / " & result2 & " (mm)"
                         form2.TextBox52.Text = result
 
-                    ElseIf multiplier = "CVQ 1200" Or multiplier = "CVQ 2400" Then
+                    ElseIf model = "CVQ 1200" Or model = "CVQ 2400" Then
 
                         result = a08
                         result2 = a07

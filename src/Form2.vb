@@ -46,10 +46,10 @@ Partial Public Class Form2
     ''' second. BeginPrint sets it back to 1, so each job starts on page one, even after a job that
     ''' was cancelled or failed after page one.
     ''' </summary>
-    Dim a As Integer = 1
+    Dim pageNumber As Integer = 1
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
-        a = 1
+        pageNumber = 1
     End Sub
 
     ''' <summary>
@@ -58,7 +58,7 @@ Partial Public Class Form2
     ''' matched only by sharing the same y value.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        If a = 1 Then
+        If pageNumber = 1 Then
 
             ' DrawImageUnscaled draws the logo at its own physical size, so a larger image can run
             ' into the title at x 350. PictureBox2.Image must be set, because DrawImageUnscaled
@@ -198,11 +198,11 @@ Partial Public Class Form2
             End If
             ' This must be advanced before returning with HasMorePages set, because the next
             ' PrintPage call chooses its page from this counter.
-            a = a + 1
-            ' True makes PrintDocument raise PrintPage again for the same job, which takes the a =
-            ' 2 branch.
+            pageNumber = pageNumber + 1
+            ' True makes PrintDocument raise PrintPage again for the same job, which takes the
+            ' pageNumber = 2 branch.
             e.HasMorePages = True
-        ElseIf a = 2 Then
+        ElseIf pageNumber = 2 Then
             ' Page two repeats the logo, the title and the optional header block, so both pages
             ' carry the same header.
             e.Graphics.DrawImageUnscaled(PictureBox2.Image, 50, 60)
@@ -355,7 +355,7 @@ Partial Public Class Form2
             e.Graphics.DrawString(TextBox76.Text, TextBox76.Font, Brushes.Black, 690, 1050)
 
             ' Resetting here lets the next Print call begin again at page one.
-            a = 1
+            pageNumber = 1
             ' False ends the job after page two. No third page is ever requested.
             e.HasMorePages = False
         End If
