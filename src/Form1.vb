@@ -30,7 +30,7 @@ Public Class Form1
             MyStream = OpenFileDialog1.OpenFile()
             ' file1 is assigned only after OpenFile succeeds. A file that cannot be opened leaves
             ' it unset.
-            file1 = OpenFileDialog1.FileName.ToString()
+            file1 = OpenFileDialog1.FileName
 
             If MyStream IsNot Nothing Then
                 MyStream.Close()
@@ -61,7 +61,6 @@ Public Class Form1
         If file1 IsNot Nothing Then
 
             Dim start As Integer
-            Dim start1 As String
 
             Dim sb As String
             Dim result As String
@@ -202,15 +201,12 @@ Public Class Form1
             Dim a1025 As String
             Dim a1040 As Object
 
-            a01 = 0
-
             ' The whole file is read into one string, and every parameter is located by searching
             ' this text.
             Dim filetext As String = My.Computer.FileSystem.ReadAllText(file1)
 
-            ' Len returns an Integer, so "10" is converted to a number. Files shorter than ten
-            ' characters get the error.
-            If Len(filetext) < "10" Then
+            ' Files shorter than ten characters get the error.
+            If Len(filetext) < 10 Then
                 MessageBox.Show("File selected is not a Dorrero GALDENIX xml file", "Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error, _
                 MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
 
@@ -1568,7 +1564,6 @@ Public Class Form1
                     If start = -1 Then
                         a1025 = start
                     Else
-                        start1 = start
                         start = start + 46
                         sb = filetext.Substring(start, 50)
                         a1025 = sb.IndexOf("<")
@@ -1582,7 +1577,6 @@ Public Class Form1
                         ' either form, so -1 falls to Parameter Unavailable.
                         a1040 = start
                     Else
-                        start1 = start
                         start = start + 46
                         sb = filetext.Substring(start, 50)
                         a1040 = sb.IndexOf("<")
@@ -1615,7 +1609,7 @@ Public Class Form1
                         ' arithmetic shift.
                         Dim number1 As Integer
                         Dim rev_string As String
-                        Dim s, r, t, q, qt As String
+                        Dim s, r, t, q As String
                         Dim b0, b1, b2, b3 As String
 
                         ' a05 and a06 each hold four character codes packed into one 32-bit
@@ -1664,9 +1658,7 @@ Public Class Form1
                         number1 = number1 And 255
                         q = Chr(number1)
 
-                        qt = q & t
-
-                        rev_string = s & r & " " & qt & " " & b3 & b2 & b1 & b0
+                        rev_string = s & r & " " & q & t & " " & b3 & b2 & b1 & b0
 
                         form2.TextBox2.Text = rev_string
 

@@ -381,7 +381,7 @@ Partial Public Class Form2
             myStream = SaveFileDialog1.OpenFile()
             ' This is reached only when OpenFile did not throw. If the file cannot be created,
             ' savefile1 keeps its previous value.
-            savefile1 = SaveFileDialog1.FileName.ToString()
+            savefile1 = SaveFileDialog1.FileName
             If (myStream IsNot Nothing) Then
                 ' The stream is closed at once so the file is not held open. Nothing is written to
                 ' it here.
